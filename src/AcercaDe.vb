@@ -1,0 +1,31 @@
+Public Class AcercaDe
+    Private Sub LinkLabel1_LinkClicked(sender As System.Object, e As System.Windows.Forms.LinkLabelLinkClickedEventArgs) Handles LinkLabel1.LinkClicked
+        System.Diagnostics.Process.Start("http://www.estudio-ejemplo.example/")
+    End Sub
+
+
+    Dim Archivo_Ini As New leer_guardar_ini.ArchivosIni(My.Application.Info.DirectoryPath + "\version.ini") 'Abrir archivo Ini.
+
+    Private Sub AcercaDe_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
+        Select Case Archivo_Ini.leer("CONFIG", "idioma", "") 'Según el idioma guardado traducir.
+
+            Case "Español"
+                Idiomas.Español()
+            Case "Galego"
+                Idiomas.Galego()
+            Case "Català"
+                Idiomas.Català()
+            Case "Português"
+                Idiomas.Português()
+            Case "English"
+                Idiomas.English()
+            Case "Deutsch"
+                Idiomas.Deutsch()
+            Case "Italiano"
+                Idiomas.Italiano()
+            Case "Français"
+                Idiomas.Français()
+
+        End Select
+    End Sub
+End Class
