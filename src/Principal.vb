@@ -179,7 +179,7 @@ Public Class Principal
 
     Private Sub OpenFileDialog1_FileOk(ByVal sender As System.Object, ByVal e As System.ComponentModel.CancelEventArgs) Handles OpenFileDialog1.FileOk
         AxShockwaveFlash1.Movie = OpenFileDialog1.FileName 'cargamos el archivo
-        Me.Text = "SWF Visualizer - " & OpenFileDialog1.FileName.Substring(InStrRev(OpenFileDialog1.FileName, "\")) 'cambiamos el título del proyecto
+        Me.Text = "SWF Visualizer - " & OpenFileDialog1.FileName.Substring(InStrRev(OpenFileDialog1.FileName, Path.DirectorySeparatorChar)) 'cambiamos el título del proyecto
         txtRuta.Text = OpenFileDialog1.FileName 'en el quadro de texto correspondiente, introducimos la ruta leída
         Timer2.Enabled = True 'reproducimos el archivo
     End Sub 'cargamos el archivo en el programa
