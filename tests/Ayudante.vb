@@ -8,11 +8,14 @@ Imports System.Threading
 ''' <summary>
 ''' What the tests share: one UI thread on which every test body runs (the program's default form
 ''' instances belong to the thread that makes them), the program's folder with its version.ini,
-''' the server stand-in reached as the proxy, and the answers to modal boxes.
+''' the server stand-in reached as the proxy, a browser stand-in on PATH, and the answers to modal
+''' boxes.
 ''' </summary>
 Module Ayudante
     Public ReadOnly Carpeta As String = SWF_Visualizer.My.MyProject.Application.Info.DirectoryPath
     Public ReadOnly Servido As String = Path.Combine(Path.GetTempPath(), "swf-pruebas-" & Process.GetCurrentProcess().Id)
+    ''' <summary>The file where the browser stand-in writes each address it opens.</summary>
+    Public ReadOnly Abiertas As String = Path.Combine(Servido, "abiertas.txt")
     ''' <summary>The texts of the message boxes shown, in order.</summary>
     Public ReadOnly Mensajes As New List(Of String)
     ''' <summary>The answers the next message boxes get; OK when empty.</summary>
@@ -22,7 +25,7 @@ Module Ayudante
     Private ReadOnly Hilo As Thread = Iniciar()
 
     Private Function Iniciar() As Thread
-        Directory.CreateDirectory(Servido)
+        Directory.CreateDirectory(Path.Combine(Servido, "navegador"))
         Dim libre As New TcpListener(IPAddress.Loopback, 0)
         libre.Start()
         Dim puerto As Integer = CType(libre.LocalEndpoint, IPEndPoint).Port
@@ -30,6 +33,11 @@ Module Ayudante
         Dim servidor As New Thread(Sub() Global.Servidor.Servidor.Main({Servido, puerto.ToString()})) With {.IsBackground = True}
         servidor.Start()
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", puerto)
+        ' The browser: a script that records the addresses it is asked to open.
+        Dim navegador As String = Path.Combine(Servido, "navegador", "xdg-open")
+        File.WriteAllText(navegador, "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & Abiertas & """" & vbLf)
+        Process.Start("chmod", "+x """ & navegador & """").WaitForExit()
+        Environment.SetEnvironmentVariable("PATH", Path.GetDirectoryName(navegador) & ":" & Environment.GetEnvironmentVariable("PATH"))
         Dim h As New Thread(AddressOf Bucle) With {.IsBackground = True}
         h.SetApartmentState(ApartmentState.STA)
         h.Start()
@@ -91,9 +99,9 @@ Module Ayudante
         If fallo IsNot Nothing Then Runtime.ExceptionServices.ExceptionDispatchInfo.Capture(fallo).Throw()
     End Sub
 
-    ''' <summary>Lets the UI thread's events run until condicion holds, for 20 s at most.</summary>
-    Public Function Esperar(ByVal condicion As Func(Of Boolean)) As Boolean
-        Dim limite As Date = Date.Now.AddSeconds(20)
+    ''' <summary>Lets the UI thread's events run until condicion holds, for 20 s unless told.</summary>
+    Public Function Esperar(ByVal condicion As Func(Of Boolean), Optional ByVal segundos As Double = 20) As Boolean
+        Dim limite As Date = Date.Now.AddSeconds(segundos)
         Do Until condicion() OrElse Date.Now > limite
             Application.DoEvents()
             Thread.Sleep(20)
@@ -102,18 +110,31 @@ Module Ayudante
     End Function
 
     ''' <summary>
-    ''' Closes the main window if it is open, writes version.ini (update check at start off unless
-    ''' the text says otherwise) and opens a new main window, as the program's start does.
+    ''' Closes the open windows, writes version.ini (update check at start off unless the text says
+    ''' otherwise; Nothing keeps the file) and opens a new main window, as the program's start does.
     ''' </summary>
     Public Function Abrir(Optional ByVal ini As String = "[CONFIG]" & vbCrLf & "actualizaciones=no buscar" & vbCrLf & "idioma=Español") As SWF_Visualizer.Principal
         For Each f As Form In Application.OpenForms.Cast(Of Form).ToList()
             f.Close()
         Next
-        File.WriteAllText(Path.Combine(Carpeta, "version.ini"), ini)
+        If ini IsNot Nothing Then File.WriteAllText(Path.Combine(Carpeta, "version.ini"), ini)
         Dim principal As SWF_Visualizer.Principal = SWF_Visualizer.My.MyProject.Forms.Principal
         principal.Show()
         Application.DoEvents()
         Return principal
+    End Function
+
+    ''' <summary>Raises a control's event through its protected On... method, as the user's action does.</summary>
+    Public Sub Disparar(ByVal control As Control, ByVal metodo As String, ByVal argumentos As EventArgs)
+        control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {argumentos})
+    End Sub
+
+    ''' <summary>Waits for the browser stand-in to be asked for an address, and gives the last one.</summary>
+    Public Function Abierta() As String
+        Esperar(Function() File.Exists(Abiertas))
+        Dim direccion As String = File.ReadAllLines(Abiertas).Last()
+        File.Delete(Abiertas)
+        Return direccion
     End Function
 
     ''' <summary>Puts a file on the server stand-in at http://HOST/PATH.</summary>
@@ -121,6 +142,11 @@ Module Ayudante
         Dim ruta As String = Path.Combine(Servido, hostRuta)
         Directory.CreateDirectory(Path.GetDirectoryName(ruta))
         File.WriteAllBytes(ruta, contenido)
+    End Sub
+
+    ''' <summary>Publishes a version on the update server stand-in.</summary>
+    Public Sub Publicar(ByVal version As String)
+        Servir("downloads.example/swf-visualizer/version.ini", Text.Encoding.UTF8.GetBytes("[VERSION]" & vbCrLf & "version=" & version & vbCrLf))
     End Sub
 
     ''' <summary>A movie of the given frame count: FWS plain, or CWS with its body zlib-compressed.</summary>
