@@ -107,8 +107,12 @@ Public Class Actualizar
 
 
         System.Threading.Thread.Sleep(3000)
-        Shell(directorio & "\SWF Visualizer.exe", AppWinStyle.NormalFocus) 'Ejecutar el nuevo programa.
-        Principal.Close()
+        Shell(directorio & Path.DirectorySeparatorChar & "SWF Visualizer.exe", AppWinStyle.NormalFocus) 'Ejecutar el nuevo programa.
+        ' A window that a modal dialog disables ignores Close, so this dialog closes first, and the
+        ' main window once the dialog's modal loop has ended and enabled it again.
+        Close()
+        Dim cerrar As New Timer With {.Interval = 100, .Enabled = True}
+        AddHandler cerrar.Tick, Sub() If Not Modal AndAlso Principal.Enabled Then cerrar.Dispose() : Principal.Close()
 
     End Sub
 End Class

@@ -20,6 +20,8 @@ Module Ayudante
     Public ReadOnly Mensajes As New List(Of String)
     ''' <summary>The answers the next message boxes get; OK when empty.</summary>
     Public ReadOnly Respuestas As New Queue(Of MsgBoxResult)
+    ''' <summary>The exceptions that the program's event handlers let out.</summary>
+    Public ReadOnly Errores As New List(Of Exception)
     Private ReadOnly Trabajos As New BlockingCollection(Of Action)
     Private ArchivoElegido As String
     Private ReadOnly Hilo As Thread = Iniciar()
@@ -45,6 +47,7 @@ Module Ayudante
     End Function
 
     Private Sub Bucle()
+        AddHandler Application.ThreadException, Sub(s, e) Errores.Add(e.Exception)
         Dim vigia As New Windows.Forms.Timer With {.Interval = 100}
         AddHandler vigia.Tick, AddressOf Contestar
         vigia.Start()
@@ -87,8 +90,10 @@ Module Ayudante
         Trabajos.Add(Sub()
                          Mensajes.Clear()
                          Respuestas.Clear()
+                         Errores.Clear()
                          Try
                              cuerpo()
+                             Assert.Empty(Errores)
                          Catch ex As Exception
                              fallo = ex
                          Finally
