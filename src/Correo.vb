@@ -73,10 +73,9 @@ Public Class Correo
         ' submission port 587 and not an implicit-SSL port.
         server.Port = 587                                           '  puerto pop3 = 995 puerto smtp = 587
         server.EnableSsl = True                                     ' Activamos la seguridad, para que se pueda usar Gmail.
-        ' Setting UseDefaultCredentials to True swaps in the Windows logon credentials, so the
-        ' explicit NetworkCredential below must be assigned after this line or the account and
-        ' password typed in the form would be replaced.
-        server.UseDefaultCredentials = True
+        ' The account and password typed in the form are the credentials sent, not the logon
+        ' credentials (which Mono does not support at all).
+        server.UseDefaultCredentials = False
 
         server.Credentials = New System.Net.NetworkCredential(txtDe.Text & "@" & ComboBoxCorreo.Text, txtPass.Text)
 

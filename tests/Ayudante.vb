@@ -13,9 +13,14 @@ Imports System.Threading
 ''' </summary>
 Module Ayudante
     Public ReadOnly Carpeta As String = SWF_Visualizer.My.MyProject.Application.Info.DirectoryPath
-    Public ReadOnly Servido As String = Path.Combine(Path.GetTempPath(), "swf-pruebas-" & Process.GetCurrentProcess().Id)
-    ''' <summary>The file where the browser stand-in writes each address it opens.</summary>
-    Public ReadOnly Abiertas As String = Path.Combine(Servido, "abiertas.txt")
+    Public ReadOnly Servido As String = Path.Combine(Path.GetTempPath(), "swf-pruebas")
+    ''' <summary>
+    ''' The browser stand-in, a folder on PATH. Mono hands an address that a program opens to no
+    ''' browser: it looks the address up on PATH as a program, so the stand-in is a script laid out
+    ''' there under the address's name that records the name it is run by.
+    ''' </summary>
+    Private ReadOnly Navegador As String = Path.Combine(Servido, "navegador")
+    Private ReadOnly Abiertas As String = Path.Combine(Servido, "abiertas.txt")
     ''' <summary>The texts of the message boxes shown, in order.</summary>
     Public ReadOnly Mensajes As New List(Of String)
     ''' <summary>The answers the next message boxes get; OK when empty.</summary>
@@ -27,7 +32,8 @@ Module Ayudante
     Private ReadOnly Hilo As Thread = Iniciar()
 
     Private Function Iniciar() As Thread
-        Directory.CreateDirectory(Path.Combine(Servido, "navegador"))
+        If Directory.Exists(Servido) Then Directory.Delete(Servido, True)
+        Directory.CreateDirectory(Navegador)
         Dim libre As New TcpListener(IPAddress.Loopback, 0)
         libre.Start()
         Dim puerto As Integer = CType(libre.LocalEndpoint, IPEndPoint).Port
@@ -35,11 +41,7 @@ Module Ayudante
         Dim servidor As New Thread(Sub() Global.Servidor.Servidor.Main({Servido, puerto.ToString()})) With {.IsBackground = True}
         servidor.Start()
         WebRequest.DefaultWebProxy = New WebProxy("127.0.0.1", puerto)
-        ' The browser: a script that records the addresses it is asked to open.
-        Dim navegador As String = Path.Combine(Servido, "navegador", "xdg-open")
-        File.WriteAllText(navegador, "#!/bin/sh" & vbLf & "echo ""$1"" >> """ & Abiertas & """" & vbLf)
-        Process.Start("chmod", "+x """ & navegador & """").WaitForExit()
-        Environment.SetEnvironmentVariable("PATH", Path.GetDirectoryName(navegador) & ":" & Environment.GetEnvironmentVariable("PATH"))
+        Environment.SetEnvironmentVariable("PATH", Navegador & ":" & Environment.GetEnvironmentVariable("PATH"))
         Dim h As New Thread(AddressOf Bucle) With {.IsBackground = True}
         h.SetApartmentState(ApartmentState.STA)
         h.Start()
@@ -132,6 +134,14 @@ Module Ayudante
     ''' <summary>Raises a control's event through its protected On... method, as the user's action does.</summary>
     Public Sub Disparar(ByVal control As Control, ByVal metodo As String, ByVal argumentos As EventArgs)
         control.GetType().GetMethod(metodo, BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(control, {argumentos})
+    End Sub
+
+    ''' <summary>Lets the browser stand-in open an address.</summary>
+    Public Sub Navegable(ByVal direccion As String)
+        Dim guion As String = Navegador & "/" & direccion
+        Directory.CreateDirectory(Path.GetDirectoryName(guion))
+        File.WriteAllText(guion, "#!/bin/sh" & vbLf & "echo ""${0#" & Navegador & "/}"" >> """ & Abiertas & """" & vbLf)
+        Process.Start("chmod", "+x """ & guion & """").WaitForExit()
     End Sub
 
     ''' <summary>Waits for the browser stand-in to be asked for an address, and gives the last one.</summary>
