@@ -17,7 +17,9 @@ Public Class AbrirUrlTests
         EnUi(Sub()
                  Dim principal = Abrir()
                  Respuestas.Enqueue(MsgBoxResult.Retry)
-                 Dim dialogo = Pedir(principal, "")
+                 principal.AbrirDesdeUrlToolStripMenuItem.PerformClick()
+                 Dim dialogo = SWF_Visualizer.My.MyProject.Forms.AbrirUrl
+                 dialogo.BotonAbrir.PerformClick()
                  Assert.Equal({"El campo no puede quedar vacío."}, Mensajes)
                  Assert.True(dialogo.Visible)
                  Respuestas.Enqueue(MsgBoxResult.Cancel)

@@ -1,10 +1,10 @@
 ''' <summary>Jobs 3 and 5 to 8: opening a local movie and moving through it.</summary>
 Public Class ReproduccionTests
-    ''' <summary>Opens a movie through the open button and its file dialog.</summary>
+    ''' <summary>Opens a movie through the file dialog of the open button, or of Archivo > Abrir for a compressed one.</summary>
     Private Shared Function Cargar(ByVal principal As SWF_Visualizer.Principal, ByVal fotogramas As Integer, ByVal comprimido As Boolean) As String
         Dim ruta = ArchivoSwf("pelicula" & fotogramas & ".swf", fotogramas, comprimido)
         Elegir(ruta)
-        principal.BotonAbrir.PerformClick()
+        If comprimido Then principal.AbrirToolStripMenuItem.PerformClick() Else principal.BotonAbrir.PerformClick()
         Return ruta
     End Function
 
@@ -46,13 +46,17 @@ Public Class ReproduccionTests
                  Dim parado = pelicula.CurrentFrame()
                  Esperar(Function() False, 0.5)
                  Assert.Equal(parado, pelicula.CurrentFrame())
-                 principal.DetenerToolStripMenuItem.PerformClick()
-                 Assert.Equal("1", pelicula.Movie)
-                 Assert.Equal("SWF Visualizer", principal.Text)
-                 Assert.Equal("", principal.txtRuta.Text)
-                 Assert.Equal("", principal.txtFrames.Text)
-                 Assert.Equal(0, principal.AxSlider1.Value)
-                 Assert.Equal(1, principal.AxSlider1.Max)
+                 For Each detener As Action In New Action() {AddressOf principal.DetenerToolStripMenuItem.PerformClick, AddressOf principal.BotonDetener.PerformClick}
+                     Cargar(principal, 50, False)
+                     Assert.True(Esperar(Function() principal.AxSlider1.Value > 0))
+                     detener()
+                     Assert.Equal("1", pelicula.Movie)
+                     Assert.Equal("SWF Visualizer", principal.Text)
+                     Assert.Equal("", principal.txtRuta.Text)
+                     Assert.Equal("", principal.txtFrames.Text)
+                     Assert.Equal(0, principal.AxSlider1.Value)
+                     Assert.Equal(1, principal.AxSlider1.Max)
+                 Next
                  Assert.Empty(Mensajes)
              End Sub)
     End Sub
