@@ -6,7 +6,7 @@ Public Class AbrirUrlTests
     ''' <summary>Types a URL in the dialog that the URL button opens and presses Abrir.</summary>
     Private Shared Function Pedir(ByVal principal As SWF_Visualizer.Principal, ByVal url As String) As SWF_Visualizer.AbrirUrl
         principal.BotonUrl.PerformClick()
-        Dim dialogo = SWF_Visualizer.My.MyProject.Forms.AbrirUrl
+        Dim dialogo = Formularios.AbrirUrl
         dialogo.TextBox1.Text = url
         dialogo.BotonAbrir.PerformClick()
         Return dialogo
@@ -18,7 +18,7 @@ Public Class AbrirUrlTests
                  Dim principal = Abrir()
                  Respuestas.Enqueue(MsgBoxResult.Retry)
                  principal.AbrirDesdeUrlToolStripMenuItem.PerformClick()
-                 Dim dialogo = SWF_Visualizer.My.MyProject.Forms.AbrirUrl
+                 Dim dialogo = Formularios.AbrirUrl
                  dialogo.BotonAbrir.PerformClick()
                  Assert.Equal({"El campo no puede quedar vacío."}, Mensajes)
                  Assert.True(dialogo.Visible)
@@ -53,7 +53,7 @@ Public Class AbrirUrlTests
                  Respuestas.Enqueue(MsgBoxResult.Yes)
                  Pedir(principal, "juegos.example/portada.html")
                  Assert.Equal({Buscar, "Cantidad de links: 3"}, Mensajes)
-                 Dim seleccion = SWF_Visualizer.My.MyProject.Forms.SeleccionarSWF
+                 Dim seleccion = Formularios.SeleccionarSWF
                  Assert.True(seleccion.Visible)
                  Assert.Equal({"http://juegos.example/a.swf", "http://juegos.example/b.swf", "http://juegos.example/a.swf"}, seleccion.ListBox1.Items.Cast(Of String))
                  seleccion.ListBox1.SelectedIndex = 1
@@ -76,7 +76,7 @@ Public Class AbrirUrlTests
                  Dim dialogo = Pedir(principal, url)
                  Assert.Equal({Buscar, "No se encontraron archivos SWF."}, Mensajes)
                  Assert.False(dialogo.Visible)
-                 Assert.False(SWF_Visualizer.My.MyProject.Forms.SeleccionarSWF.Visible)
+                 Assert.False(Formularios.SeleccionarSWF.Visible)
              End Sub)
     End Sub
 

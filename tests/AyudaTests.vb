@@ -1,12 +1,5 @@
 ''' <summary>Jobs 14 to 18: the bug report, the news, About, Donate and closing.</summary>
 Public Class AyudaTests
-    ''' <summary>The UI thread's default form instances.</summary>
-    Private Shared ReadOnly Property Formularios As SWF_Visualizer.My.MyProject.MyForms
-        Get
-            Return SWF_Visualizer.My.MyProject.Forms
-        End Get
-    End Property
-
     <Fact>
     Public Sub A_report_by_form_that_cannot_be_sent_keeps_the_form_and_the_guestbook_opens_in_the_browser()
         EnUi(Sub()

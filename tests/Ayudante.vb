@@ -67,7 +67,7 @@ Module Ayudante
             End If
         Next
         If ArchivoElegido Is Nothing Then Return
-        Dim dialogo As OpenFileDialog = SWF_Visualizer.My.MyProject.Forms.Principal.OpenFileDialog1
+        Dim dialogo As OpenFileDialog = Formularios.Principal.OpenFileDialog1
         Dim ventana As Form = Campo(Of Form)(dialogo, "form")
         If ventana IsNot Nothing AndAlso ventana.Visible Then
             Campo(Of ComboBox)(dialogo, "fileNameComboBox").Text = ArchivoElegido
@@ -79,6 +79,13 @@ Module Ayudante
     Private Function Campo(Of T)(ByVal dialogo As FileDialog, ByVal nombre As String) As T
         Return CType(GetType(FileDialog).GetField(nombre, BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(dialogo), T)
     End Function
+
+    ''' <summary>The UI thread's default form instances.</summary>
+    Public ReadOnly Property Formularios As SWF_Visualizer.My.MyProject.MyForms
+        Get
+            Return SWF_Visualizer.My.MyProject.Forms
+        End Get
+    End Property
 
     ''' <summary>The file the next file dialog picks.</summary>
     Public Sub Elegir(ByVal ruta As String)
@@ -125,7 +132,7 @@ Module Ayudante
             f.Close()
         Next
         If ini IsNot Nothing Then File.WriteAllText(Path.Combine(Carpeta, "version.ini"), ini)
-        Dim principal As SWF_Visualizer.Principal = SWF_Visualizer.My.MyProject.Forms.Principal
+        Dim principal As SWF_Visualizer.Principal = Formularios.Principal
         principal.Show()
         Application.DoEvents()
         Return principal

@@ -1,12 +1,5 @@
 ''' <summary>Job 12, the language, and job 13, the hover help, with the rules they rest on.</summary>
 Public Class IdiomaTests
-    ''' <summary>The UI thread's default form instances.</summary>
-    Private Shared ReadOnly Property Formularios As SWF_Visualizer.My.MyProject.MyForms
-        Get
-            Return SWF_Visualizer.My.MyProject.Forms
-        End Get
-    End Property
-
     Private Shared Function Idioma() As String
         Return New leer_guardar_ini.ArchivosIni(Path.Combine(Carpeta, "version.ini")).leer("CONFIG", "idioma", "")
     End Function

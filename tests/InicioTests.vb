@@ -15,7 +15,7 @@ Public Class InicioTests
     Public Sub Start_applies_the_saved_settings_and_stores_the_version()
         EnUi(Sub()
                  Arrancar()
-                 Assert.False(SWF_Visualizer.My.MyProject.Forms.DescargarArchivos.Visible)
+                 Assert.False(Formularios.DescargarArchivos.Visible)
                  Dim principal = Abrir("[CONFIG]" & vbCrLf & "version=1000" & vbCrLf & "ver=no escalar" & vbCrLf & "actualizaciones=no buscar" & vbCrLf & "idioma=English")
                  Assert.Equal(3, principal.AxShockwaveFlash1.ScaleMode)
                  Assert.True(principal.NoEscalarToolStripMenuItem.Checked)

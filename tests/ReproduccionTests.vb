@@ -74,7 +74,7 @@ Public Class ReproduccionTests
                  Assert.Equal(14, Mensajes.Count)
                  Assert.All(Mensajes, Sub(m) Assert.Equal("No hay ningún archivo cargado." & vbCrLf & "Necesitas cargar uno antes de usar esta función.", m))
                  Assert.Equal("1", principal.AxShockwaveFlash1.Movie)
-                 Assert.False(SWF_Visualizer.My.MyProject.Forms.Fotograma.Visible)
+                 Assert.False(Formularios.Fotograma.Visible)
              End Sub)
     End Sub
 
@@ -85,7 +85,7 @@ Public Class ReproduccionTests
                  Cargar(principal, 50, False)
                  principal.BotonPausa.PerformClick()
                  principal.IrAlFotogramaToolStripMenuItem.PerformClick()
-                 Dim fotograma = SWF_Visualizer.My.MyProject.Forms.Fotograma
+                 Dim fotograma = Formularios.Fotograma
                  Assert.True(fotograma.Visible)
                  Dim letra As New KeyPressEventArgs("a"c), cifra As New KeyPressEventArgs("7"c)
                  Disparar(fotograma.TextBox1, "OnKeyPress", letra)
@@ -101,7 +101,7 @@ Public Class ReproduccionTests
                  fotograma.BotonAceptar.PerformClick()
                  Assert.False(fotograma.Visible)
                  principal.BotonIrAFrame.PerformClick()
-                 fotograma = SWF_Visualizer.My.MyProject.Forms.Fotograma
+                 fotograma = Formularios.Fotograma
                  fotograma.TextBox1.Text = "20"
                  fotograma.BotonAceptar.PerformClick()
                  Assert.Equal(20, principal.AxShockwaveFlash1.CurrentFrame())
