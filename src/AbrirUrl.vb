@@ -11,7 +11,7 @@ Public Class AbrirUrl
     ''' Three outcomes are handled: an empty field, a URL not ending in "swf" (with an optional page
     ''' search), or a direct SWF link.
     ''' </summary>
-    Private Sub BotonAbrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BotonAbrir.Click
+    Private Async Sub BotonAbrir_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BotonAbrir.Click
         Dim Archivo As String = TextBox1.Text
         ' The extension is everything after the last "."; with no "." at all, InStrRev gives 0 and
         ' Mid returns the whole text. The comparison is case-sensitive, so "FILE.SWF" or
@@ -92,8 +92,8 @@ Public Class AbrirUrl
                                          MsgBoxStyle.YesNo), String)
                 If (resultado = vbYes) Then
                     Me.Cursor = Cursors.WaitCursor
-                    ' Get_request returns the exception text instead of raising, so a failed
-                    ' download is not empty here and is searched for links like a page.
+                    ' Get_request shows a failed download and returns String.Empty for it, so
+                    ' only a page is searched for links.
                     Dim response As String = Get_request(TextBox1.Text)
                     If response <> String.Empty Then
                         With SeleccionarSWF.ListBox1
@@ -301,8 +301,8 @@ Public Class AbrirUrl
             Principal.AxShockwaveFlash1.Movie = TextBox1.Text
             Principal.Text = "SWF Visualizer - " & TextBox1.Text.Substring(InStrRev(TextBox1.Text, "/"))
             Principal.txtRuta.Text = TextBox1.Text
-            ' This blocks the UI thread for 5 seconds, and Timer2 starts only after that pause.
-            Threading.Thread.Sleep(5000)
+            ' Timer2 starts only after a pause of 5 seconds, which leaves the windows free to answer.
+            Await Threading.Tasks.Task.Delay(5000)
             Principal.Timer2.Enabled = True
             Me.Close()
         End If
@@ -373,19 +373,23 @@ Public Class AbrirUrl
             End If
             ' GetResponse throws for error status codes as well as network failures, and both land
             ' in the Catch.
-            Dim response As System.Net.HttpWebResponse = request.GetResponse
-            ' The reader decodes as UTF-8 unless the body starts with a byte order mark. The
-            ' response charset is not consulted.
-            Dim istream As IO.StreamReader = New IO.StreamReader(response.GetResponseStream)
-            Dim resp As String = ""
-            resp = istream.ReadToEnd
-            istream.Close()
-            response.Close()
-            Return resp
+            Using response As System.Net.HttpWebResponse = request.GetResponse
+                ' The reader decodes as UTF-8 unless the body starts with a byte order mark. The
+                ' response charset is not consulted.
+                Using istream As IO.StreamReader = New IO.StreamReader(response.GetResponseStream)
+                    Dim resp As String = ""
+                    resp = istream.ReadToEnd
+                    istream.Close()
+                    response.Close()
+                    Return resp
+                End Using
+            End Using
         Catch ex As Exception
-            ' The error text is returned in place of the page, so callers only see String.Empty
-            ' when the body itself was empty.
-            Return ex.ToString
+            ' The error is shown, and callers get String.Empty, as for an empty page, so the
+            ' dialog stays open for another URL.
+            MsgBox(ex.Message, MsgBoxStyle.Critical)
+            Me.Cursor = Cursors.Default
+            Return String.Empty
         End Try
     End Function
 

@@ -41,13 +41,13 @@ Public Class Actualizar
 
     Private Sub downloader_DownloadProgressChanged(ByVal sender As Object, ByVal e As System.Net.DownloadProgressChangedEventArgs) Handles downloader.DownloadProgressChanged
 
-        If e.BytesReceived / 1024 > 1045876 Then
+        If e.BytesReceived / 1024 > 1048576 Then
 
             ProgressBar1.Value = e.ProgressPercentage
             Label1.Text = e.ProgressPercentage & " %"
             Label2.Text = Math.Round(e.BytesReceived / 1024 / 1024 / 1024, 2).ToString & " GB / " & Math.Round(e.TotalBytesToReceive / 1024 / 1024 / 1024, 2).ToString & " GB"
 
-        ElseIf e.BytesReceived / 1024 > 1024 And e.BytesReceived / 1024 < 1045876 Then
+        ElseIf e.BytesReceived / 1024 > 1024 And e.BytesReceived / 1024 < 1048576 Then
 
             ProgressBar1.Value = e.ProgressPercentage
             Label1.Text = e.ProgressPercentage & " %"
@@ -68,6 +68,12 @@ Public Class Actualizar
     End Sub
 
     Private Sub downloader_DownloadFileCompleted(ByVal sender As Object, e As System.ComponentModel.AsyncCompletedEventArgs) Handles downloader.DownloadFileCompleted
+        If e.Error IsNot Nothing Then 'si la descarga falló no se sustituye el programa
+            MsgBox(e.Error.Message, MsgBoxStyle.Critical)
+            File.Delete(directorio & "\SWF Visualizer_new.exe")
+            Close()
+            Exit Sub
+        End If
         Visible = False
         If Principal.EspañolToolStripMenuItem.Checked = True Then
 

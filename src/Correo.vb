@@ -35,53 +35,53 @@ Public Class Correo
         ' Voy a crear un correo con las caracteristicas:
         ' Desde: mi email
         ' Para: recipient
-        Dim Correo As New System.Net.Mail.MailMessage(New System.Net.Mail.MailAddress(txtDe.Text & "@" & ComboBoxCorreo.Text), New System.Net.Mail.MailAddress(txtPara.Text))
-
-        With Correo
-            ' The subject is prefixed, so "Bug" becomes "SWF Visualizer: Bug".
-            .Subject = "SWF Visualizer: " & txtAsunto.Text           ' Añadimos texto en el asunto.
-            .IsBodyHtml = True
-            .Body = txtMensaje.Text
-            .From = New System.Net.Mail.MailAddress(txtDe.Text & "@" & ComboBoxCorreo.Text)
-            .ReplyTo = New System.Net.Mail.MailAddress(txtPara.Text)
-        End With
-        '  La linea .IsBodyHtml =False marca el email como en formato texto.
-        ' Si la pones a True, sera HTML, de esta forma puedes resaltar palabras, usar colores, etc.
-        '  Servidor smtp segun el dominio elegido:
-        Dim server As System.Net.Mail.SmtpClient
-        server = New System.Net.Mail.SmtpClient
-        ' Every Microsoft domain in the list uses smtp.live.com. A domain added to the combo
-        ' without a branch here leaves Host unset, and Send then fails into the Catch.
-        If ComboBoxCorreo.Text = "hotmail.com" Then
-            server.Host = "smtp.live.com"
-        End If
-        If ComboBoxCorreo.Text = "hotmail.es" Then
-            server.Host = "smtp.live.com"
-        End If
-        If ComboBoxCorreo.Text = "live.com" Then
-            server.Host = "smtp.live.com"
-        End If
-        If ComboBoxCorreo.Text = "msn.com" Then
-            server.Host = "smtp.live.com"
-        End If
-        If ComboBoxCorreo.Text = "gmail.com" Then
-            server.Host = "smtp.gmail.com"
-        End If
-
-
-        ' SmtpClient only does explicit TLS (STARTTLS), which is why EnableSsl goes with the
-        ' submission port 587 and not an implicit-SSL port.
-        server.Port = 587                                           '  puerto pop3 = 995 puerto smtp = 587
-        server.EnableSsl = True                                     ' Activamos la seguridad, para que se pueda usar Gmail.
-        ' The account and password typed in the form are the credentials sent, not the logon
-        ' credentials (which Mono does not support at all).
-        server.UseDefaultCredentials = False
-
-        server.Credentials = New System.Net.NetworkCredential(txtDe.Text & "@" & ComboBoxCorreo.Text, txtPass.Text)
-
-
-        '   Aqui enviamos el email 
         Try
+            Dim Correo As New System.Net.Mail.MailMessage(New System.Net.Mail.MailAddress(txtDe.Text & "@" & ComboBoxCorreo.Text), New System.Net.Mail.MailAddress(txtPara.Text))
+
+            With Correo
+                ' The subject is prefixed, so "Bug" becomes "SWF Visualizer: Bug".
+                .Subject = "SWF Visualizer: " & txtAsunto.Text           ' Añadimos texto en el asunto.
+                .IsBodyHtml = True
+                .Body = txtMensaje.Text
+                .From = New System.Net.Mail.MailAddress(txtDe.Text & "@" & ComboBoxCorreo.Text)
+                .ReplyTo = New System.Net.Mail.MailAddress(txtDe.Text & "@" & ComboBoxCorreo.Text)
+            End With
+            '  La linea .IsBodyHtml =False marca el email como en formato texto.
+            ' Si la pones a True, sera HTML, de esta forma puedes resaltar palabras, usar colores, etc.
+            '  Servidor smtp segun el dominio elegido:
+            Dim server As System.Net.Mail.SmtpClient
+            server = New System.Net.Mail.SmtpClient
+            ' Every Microsoft domain in the list uses smtp.live.com. A domain added to the combo
+            ' without a branch here leaves Host unset, and Send then fails into the Catch.
+            If ComboBoxCorreo.Text = "hotmail.com" Then
+                server.Host = "smtp.live.com"
+            End If
+            If ComboBoxCorreo.Text = "hotmail.es" Then
+                server.Host = "smtp.live.com"
+            End If
+            If ComboBoxCorreo.Text = "live.com" Then
+                server.Host = "smtp.live.com"
+            End If
+            If ComboBoxCorreo.Text = "msn.com" Then
+                server.Host = "smtp.live.com"
+            End If
+            If ComboBoxCorreo.Text = "gmail.com" Then
+                server.Host = "smtp.gmail.com"
+            End If
+
+
+            ' SmtpClient only does explicit TLS (STARTTLS), which is why EnableSsl goes with the
+            ' submission port 587 and not an implicit-SSL port.
+            server.Port = 587                                           '  puerto pop3 = 995 puerto smtp = 587
+            server.EnableSsl = True                                     ' Activamos la seguridad, para que se pueda usar Gmail.
+            ' The account and password typed in the form are the credentials sent, not the logon
+            ' credentials (which Mono does not support at all).
+            server.UseDefaultCredentials = False
+
+            server.Credentials = New System.Net.NetworkCredential(txtDe.Text & "@" & ComboBoxCorreo.Text, txtPass.Text)
+
+
+            '   Aqui enviamos el email 
             ' Send blocks the UI thread until the server answers or the default 100-second timeout
             ' expires.
             server.Send(Correo)

@@ -90,7 +90,12 @@ Public Class Principal
             'eliminamos el archivo versión ya que será sustituido por otro
             File.Delete(directorio & "\version_comprobar.ini")
 
-            My.Computer.Network.DownloadFile("http://downloads.example/swf-visualizer/version.ini", directorio & "\version_comprobar.ini") 'se descarga el archivo de versión para comprobar si hay que actualizar
+            Try
+                My.Computer.Network.DownloadFile("http://downloads.example/swf-visualizer/version.ini", directorio & "\version_comprobar.ini") 'se descarga el archivo de versión para comprobar si hay que actualizar
+            Catch ex As System.Net.WebException 'si el servidor no responde avisamos del error
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
 
             Dim version_aplicacion As String = Archivo_Ini.leer("CONFIG", "Version", Me.version_aplicacion) 'leemos la versión de la aplicación
 
@@ -99,7 +104,7 @@ Public Class Principal
 
             File.Delete(directorio & "\version_comprobar.ini") 'eliminamos el archivo versión ya que ya no lo necesitamos
 
-            If version_publicada_nueva > version_aplicacion Then 'si la versión descargada es mayor que la que tenemos en el disco duro...
+            If Val(version_publicada_nueva) > Val(version_aplicacion) Then 'si la versión descargada es mayor que la que tenemos en el disco duro...
                 If EspañolToolStripMenuItem.Checked Then 'si el idioma es español ponemos el español y nos preguntará si queremos actualizar
                     Dim actualizarSi As String
                     actualizarSi = MsgBox("Existe una nueva versión. ¿Desea actualizar?", MsgBoxStyle.YesNo)
@@ -359,7 +364,7 @@ Public Class Principal
                 MsgBox("Il n'ya pas de fichier chargé." & vbCrLf & "Vous devez charger un avant d'utiliser cette fonction.", MsgBoxStyle.Exclamation)
             End If
         Else
-            AxShockwaveFlash1.GotoFrame(AxShockwaveFlash1.TotalFrames) 'nos llevamos al último fotograma
+            AxShockwaveFlash1.GotoFrame(AxShockwaveFlash1.TotalFrames - 1) 'nos llevamos al último fotograma
         End If
     End Sub 'nos llevamos al último fotograma
     Private Sub BotonIrAFrame_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BotonIrAFrame.Click
@@ -619,7 +624,12 @@ Public Class Principal
             'eliminamos el archivo versión ya que será sustituido por otro
             File.Delete(directorio & "\version_comprobar.ini")
 
-            My.Computer.Network.DownloadFile("http://downloads.example/swf-visualizer/version.ini", directorio & "\version_comprobar.ini") 'se descarga el archivo de versión para comprobar si hay que actualizar
+            Try
+                My.Computer.Network.DownloadFile("http://downloads.example/swf-visualizer/version.ini", directorio & "\version_comprobar.ini") 'se descarga el archivo de versión para comprobar si hay que actualizar
+            Catch ex As System.Net.WebException 'si el servidor no responde avisamos del error
+                MsgBox(ex.Message, MsgBoxStyle.Critical)
+                Exit Sub
+            End Try
 
             Dim version_aplicacion As String = Archivo_Ini.leer("CONFIG", "Version", Me.version_aplicacion) 'leemos la versión de la aplicación
 
@@ -628,7 +638,7 @@ Public Class Principal
 
             File.Delete(directorio & "\version_comprobar.ini") 'eliminamos el archivo versión ya que ya no lo necesitamos
 
-            If version_publicada_nueva > version_aplicacion Then 'si la versión descargada es mayor que la que tenemos en el disco duro...
+            If Val(version_publicada_nueva) > Val(version_aplicacion) Then 'si la versión descargada es mayor que la que tenemos en el disco duro...
                 If EspañolToolStripMenuItem.Checked Then 'si el idioma es español ponemos el español y nos preguntará si queremos actualizar
                     Dim actualizarSi As String
                     actualizarSi = MsgBox("Existe una nueva versión. ¿Desea actualizar?", MsgBoxStyle.YesNo)
@@ -866,7 +876,7 @@ Public Class Principal
                 MsgBox("Il n'ya pas de fichier chargé." & vbCrLf & "Vous devez charger un avant d'utiliser cette fonction.", MsgBoxStyle.Exclamation)
             End If
         Else
-            AxShockwaveFlash1.GotoFrame(AxShockwaveFlash1.TotalFrames) 'nos llevamos al último fotograma
+            AxShockwaveFlash1.GotoFrame(AxShockwaveFlash1.TotalFrames - 1) 'nos llevamos al último fotograma
         End If
     End Sub 'nos llevamos al último fotograma
     Private Sub IrAlFotogramaToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles IrAlFotogramaToolStripMenuItem.Click

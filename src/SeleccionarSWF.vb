@@ -1,7 +1,7 @@
 Imports System.Threading
 
 Public Class SeleccionarSWF
-    Private Sub BotonAbrir_Click(sender As System.Object, e As System.EventArgs) Handles BotonAbrir.Click
+    Private Async Sub BotonAbrir_Click(sender As System.Object, e As System.EventArgs) Handles BotonAbrir.Click
         ' With nothing selected the click does nothing and the dialog stays open.
         If ListBox1.SelectedItem Is Nothing Then Exit Sub
 
@@ -10,8 +10,8 @@ Public Class SeleccionarSWF
 
         Principal.txtRuta.Text = ListBox1.SelectedItem
 
-        ' Blocks this thread; Timer2 is enabled only after the pause.
-        System.Threading.Thread.Sleep(5000) ' 5000 ms = 5 segundos
+        ' Timer2 is enabled only after the pause, which leaves the windows free to answer meanwhile.
+        Await Tasks.Task.Delay(5000) ' 5000 ms = 5 segundos
 
         Principal.Timer2.Enabled = True
         Me.Close()

@@ -33,8 +33,13 @@ Public Class AbrirUrlTests
         Servir("juegos.example/flash/nave.swf", Swf(120, True))
         EnUi(Sub()
                  Dim principal = Abrir()
+                 Dim reloj = Stopwatch.StartNew()
                  Dim dialogo = Pedir(principal, "http://juegos.example/flash/nave.swf")
-                 Assert.False(dialogo.Visible)
+                 ' The pause before the counter starts leaves the windows answering.
+                 Assert.True(reloj.Elapsed.TotalSeconds < 2)
+                 Assert.False(principal.Timer2.Enabled)
+                 Assert.True(Esperar(Function() Not dialogo.Visible))
+                 Assert.True(principal.Timer2.Enabled)
                  Assert.Equal("SWF Visualizer - nave.swf", principal.Text)
                  Assert.Equal("http://juegos.example/flash/nave.swf", principal.txtRuta.Text)
                  Assert.Equal(120, principal.AxShockwaveFlash1.TotalFrames)
@@ -57,25 +62,33 @@ Public Class AbrirUrlTests
                  Assert.True(seleccion.Visible)
                  Assert.Equal({"http://juegos.example/a.swf", "http://juegos.example/b.swf", "http://juegos.example/a.swf"}, seleccion.ListBox1.Items.Cast(Of String))
                  seleccion.ListBox1.SelectedIndex = 1
+                 Dim reloj = Stopwatch.StartNew()
                  seleccion.BotonAbrir.PerformClick()
-                 Assert.False(seleccion.Visible)
+                 Assert.True(reloj.Elapsed.TotalSeconds < 2)
+                 Assert.True(Esperar(Function() Not seleccion.Visible))
+                 Assert.True(principal.Timer2.Enabled)
                  Assert.Equal("http://juegos.example/b.swf", principal.AxShockwaveFlash1.Movie)
                  Assert.Equal("SWF Visualizer - b.swf", principal.Text)
                  Assert.Equal(33, principal.AxShockwaveFlash1.TotalFrames)
              End Sub)
     End Sub
 
-    <Theory>
-    <InlineData("http://juegos.example/sin-enlaces.html")>
-    <InlineData("http://juegos.example/no-existe.html")>
-    Public Sub A_page_without_links_or_a_failed_request_says_none_was_found(ByVal url As String)
+    <Fact>
+    Public Sub A_page_without_links_says_none_was_found_and_a_failed_request_shows_its_error()
         Servir("juegos.example/sin-enlaces.html", Text.Encoding.UTF8.GetBytes("<p>Nada</p>"))
         EnUi(Sub()
                  Dim principal = Abrir()
                  Respuestas.Enqueue(MsgBoxResult.Yes)
-                 Dim dialogo = Pedir(principal, url)
+                 Dim dialogo = Pedir(principal, "http://juegos.example/sin-enlaces.html")
                  Assert.Equal({Buscar, "No se encontraron archivos SWF."}, Mensajes)
                  Assert.False(dialogo.Visible)
+                 Assert.False(Formularios.SeleccionarSWF.Visible)
+                 Mensajes.Clear()
+                 Respuestas.Enqueue(MsgBoxResult.Yes)
+                 dialogo = Pedir(principal, "http://juegos.example/no-existe.html")
+                 Assert.Equal(2, Mensajes.Count)
+                 Assert.Contains("404", Mensajes(1))
+                 Assert.True(dialogo.Visible)
                  Assert.False(Formularios.SeleccionarSWF.Visible)
              End Sub)
     End Sub

@@ -4,7 +4,7 @@ Public Class ActualizacionTests
     Private Const ConInicio As String = "[CONFIG]" & vbCrLf & "actualizaciones=buscar" & vbCrLf & "idioma=Español"
 
     <Fact>
-    Public Sub The_flag_is_saved_and_restored_and_the_check_at_start_offers_only_a_newer_version()
+    Public Sub The_flag_is_saved_and_restored_and_the_check_at_start_offers_only_a_newer_version_or_shows_its_error()
         Publicar("1300")
         EnUi(Sub()
                  Dim principal = Abrir(ConInicio)
@@ -23,6 +23,10 @@ Public Class ActualizacionTests
                  Assert.False(principal.Timer1.Enabled)
                  principal.BuscarActualizacionesAlInicioToolStripMenuItem.PerformClick()
                  Assert.Equal("buscar", New leer_guardar_ini.ArchivosIni(Path.Combine(Carpeta, "version.ini")).leer("CONFIG", "actualizaciones", ""))
+                 File.Delete(Path.Combine(Servido, "downloads.example", "swf-visualizer", "version.ini"))
+                 Abrir(ConInicio)
+                 Assert.True(Esperar(Function() Mensajes.Count > 1, 4))
+                 Assert.Contains("404", Mensajes(1))
              End Sub)
     End Sub
 
@@ -35,7 +39,11 @@ Public Class ActualizacionTests
                  Publicar("1400")
                  Respuestas.Enqueue(MsgBoxResult.No)
                  principal.BuscarActualizacionesToolStripMenuItem.PerformClick()
-                 Assert.Equal({"No hay nuevas actualizaciones.", Oferta}, Mensajes)
+                 ' 1.10.0.0 is newer than 1.3.0.0, though its digits sort before them as text.
+                 Publicar("11000")
+                 Respuestas.Enqueue(MsgBoxResult.No)
+                 principal.BuscarActualizacionesToolStripMenuItem.PerformClick()
+                 Assert.Equal({"No hay nuevas actualizaciones.", Oferta, Oferta}, Mensajes)
                  Assert.False(File.Exists(Path.Combine(Carpeta, "version_comprobar.ini")))
              End Sub)
     End Sub
@@ -64,6 +72,24 @@ Public Class ActualizacionTests
                 Process.GetProcessById(id).Kill()
             Next
         End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_failed_download_of_the_update_shows_its_error_and_keeps_the_program()
+        Dim programa = Path.Combine(Carpeta, "SWF Visualizer.exe")
+        Dim antes = File.ReadAllBytes(programa)
+        File.Delete(Path.Combine(Servido, "descargas.estudio-ejemplo.example", "SWF Visualizer", "SWF Visualizer.exe"))
+        Publicar("1400")
+        EnUi(Sub()
+                 Dim principal = Abrir()
+                 Respuestas.Enqueue(MsgBoxResult.Yes)
+                 principal.BuscarActualizacionesToolStripMenuItem.PerformClick()
+                 Assert.Equal(2, Mensajes.Count)
+                 Assert.Contains("404", Mensajes(1))
+                 Assert.True(principal.Visible)
+             End Sub)
+        Assert.Equal(antes, File.ReadAllBytes(programa))
+        Assert.False(File.Exists(Path.Combine(Carpeta, "SWF Visualizer_new.exe")))
     End Sub
 
     ''' <summary>The processes that run the program from its folder.</summary>

@@ -21,6 +21,10 @@ Public Class AyudaTests
                                "- Haber puesto un correo válido." & vbCrLf & "- Haber puesto bien la contraseña."}, Mensajes)
                  Assert.True(correo.Visible)
                  Assert.Equal("No abre el archivo.", correo.txtMensaje.Text)
+                 correo.txtPara.Text = ""
+                 correo.EnviarCorreo.PerformClick()
+                 Assert.Equal(2, Mensajes.Count)
+                 Assert.Equal(Mensajes(0), Mensajes(1))
                  Navegable("http://libros.example/firmar.php?id=123456")
                  principal.ReportarBugODarOpinionesToolStripMenuItem.PerformClick()
                  Formularios.SeleccionarViaReporte.ComboBox1.Text = "Libro de visitas"

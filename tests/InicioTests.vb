@@ -4,12 +4,14 @@ Imports Microsoft.VisualBasic.ApplicationServices
 Public Class InicioTests
     Private Shared ReadOnly Dlls As String() = {"AxInterop.MSComctlLib.dll", "Interop.MSComctlLib.dll", "AxInterop.ShockwaveFlashObjects.dll", "Interop.ShockwaveFlashObjects.dll"}
 
-    ''' <summary>Raises the application's Startup event, which runs the startup check.</summary>
-    Private Shared Sub Arrancar()
+    ''' <summary>Raises the application's Startup event, which runs the startup check, and gives its arguments.</summary>
+    Private Shared Function Arrancar() As StartupEventArgs
         Dim aplicacion As WindowsFormsApplicationBase = SWF_Visualizer.My.MyProject.Application
+        Dim argumentos As New StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)(New String() {}))
         GetType(WindowsFormsApplicationBase).GetMethod("OnStartup", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance) _
-            .Invoke(aplicacion, {New StartupEventArgs(New ObjectModel.ReadOnlyCollection(Of String)(New String() {}))})
-    End Sub
+            .Invoke(aplicacion, {argumentos})
+        Return argumentos
+    End Function
 
     <Fact>
     Public Sub Start_applies_the_saved_settings_and_stores_the_version()
@@ -50,6 +52,24 @@ Public Class InicioTests
             For Each dll In Dlls
                 File.WriteAllBytes(Path.Combine(Carpeta, dll), guardadas(dll))
             Next
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub A_failed_download_shows_its_error_leaves_no_file_and_cancels_the_start()
+        Dim ruta = Path.Combine(Carpeta, Dlls(1))
+        Dim guardada = File.ReadAllBytes(ruta)
+        File.Delete(Path.Combine(Servido, "downloads.example", "Proyectos", "SWF Visualizer", Dlls(1)))
+        File.Delete(ruta)
+        Try
+            EnUi(Sub()
+                     Assert.True(Arrancar().Cancel)
+                     Assert.Equal(1, Mensajes.Count)
+                     Assert.Contains("404", Mensajes(0))
+                     Assert.False(File.Exists(ruta))
+                 End Sub)
+        Finally
+            File.WriteAllBytes(ruta, guardada)
         End Try
     End Sub
 End Class

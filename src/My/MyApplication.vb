@@ -19,8 +19,9 @@ Namespace My
                 FSO.FileExists(Ruta & "\AxInterop.ShockwaveFlashObjects.dll") And _
                 FSO.FileExists(Ruta & "\Interop.ShockwaveFlashObjects.dll") Then
             Else
-                ' ShowDialog blocks, so the main window appears only after this dialog closes.
-                DescargarArchivos.ShowDialog()
+                ' ShowDialog blocks, so the main window appears only after this dialog closes, and
+                ' not at all when a download failed.
+                e.Cancel = DescargarArchivos.ShowDialog() = DialogResult.Abort
             End If
         End Sub
 
