@@ -11,22 +11,22 @@ Public Class Correo
         ' The form's labels follow the language saved in the ini file, but the message boxes below
         ' follow whichever language menu item is checked in Principal. If no item is checked, no
         ' box is shown, though the form still closes on success.
-        Dim ValorVariable As String = Archivo_Ini.leer("CONFIG", "idioma", "")
-        If ValorVariable = "Español" Then                           '// Si está configurado en español.
+        Dim idioma As String = Archivo_Ini.leer("CONFIG", "idioma", "")
+        If idioma = "Español" Then                           '// Si está configurado en español.
             Call Idiomas.Español()
-        ElseIf ValorVariable = "Galego" Then                           '// Si está configurado en idioma galego.
+        ElseIf idioma = "Galego" Then                           '// Si está configurado en idioma galego.
             Call Idiomas.Galego()
-        ElseIf ValorVariable = "Català" Then                           '// Si está configurado en idioma catalán.
+        ElseIf idioma = "Català" Then                           '// Si está configurado en idioma catalán.
             Call Idiomas.Català()
-        ElseIf ValorVariable = "Português" Then
+        ElseIf idioma = "Português" Then
             Call Idiomas.Português()
-        ElseIf ValorVariable = "English" Then
+        ElseIf idioma = "English" Then
             Call Idiomas.English()
-        ElseIf ValorVariable = "Deutsch" Then
+        ElseIf idioma = "Deutsch" Then
             Call Idiomas.Deutsch()
-        ElseIf ValorVariable = "Italiano" Then
+        ElseIf idioma = "Italiano" Then
             Call Idiomas.Italiano()
-        ElseIf ValorVariable = "Français" Then
+        ElseIf idioma = "Français" Then
             Call Idiomas.Français()
         End If
     End Sub
