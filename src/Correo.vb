@@ -44,7 +44,7 @@ Public Class Correo
                 .IsBodyHtml = True
                 .Body = txtMensaje.Text
                 .From = New System.Net.Mail.MailAddress(txtDe.Text & "@" & ComboBoxCorreo.Text)
-                .ReplyTo = New System.Net.Mail.MailAddress(txtDe.Text & "@" & ComboBoxCorreo.Text)
+                .ReplyToList.Add(New System.Net.Mail.MailAddress(txtDe.Text & "@" & ComboBoxCorreo.Text))
             End With
             '  La linea .IsBodyHtml =False marca el email como en formato texto.
             ' Si la pones a True, sera HTML, de esta forma puedes resaltar palabras, usar colores, etc.
