@@ -18,14 +18,13 @@ Public Class AbrirUrl
         ' "a.swf?x=1" do not count as direct links and go to the search branch.
         Dim Extension As String = Mid(Archivo, InStrRev(Archivo, ".") + 1)
         Dim ExtensionValida As String = "swf"
-        Dim resultado, _
-        resultado_es, resultado_gl, resultado_ca, resultado_pr, resultado_en, resultado_de, resultado_it, resultado_fr, _
+        Dim resultado_es, resultado_gl, resultado_ca, resultado_pr, resultado_en, resultado_de, resultado_it, resultado_fr, _
         respuesta_es, respuesta_gl, respuesta_ca, respuesta_pr, respuesta_en, respuesta_de, respuesta_it, respuesta_fr As String
         ' Only the first checked language in this order is used. If none is checked, no message
         ' appears and the dialog stays open.
         If (TextBox1.Text = "") Then
             If Principal.EspañolToolStripMenuItem.Checked = True Then
-                resultado_es = CType(MsgBox("El campo no puede quedar vacío.", MsgBoxStyle.RetryCancel), String)
+                resultado_es = MsgBox("El campo no puede quedar vacío.", MsgBoxStyle.RetryCancel)
                 ' Retry leaves the dialog open for another attempt, and any other answer closes
                 ' it.
                 If (resultado_es = vbRetry) Then
@@ -34,49 +33,49 @@ Public Class AbrirUrl
                     Me.Close()
                 End If
             ElseIf Principal.GalegoToolStripMenuItem.Checked = True Then
-                resultado_gl = CType(MsgBox("O campo non pode quedar valeiro.", MsgBoxStyle.RetryCancel), String)
+                resultado_gl = MsgBox("O campo non pode quedar valeiro.", MsgBoxStyle.RetryCancel)
                 If (resultado_gl = vbRetry) Then
                     Exit Sub
                 Else
                     Me.Close()
                 End If
             ElseIf Principal.CatalàToolStripMenuItem.Checked = True Then
-                resultado_ca = CType(MsgBox("El camp no pot quedar buit.", MsgBoxStyle.RetryCancel), String)
+                resultado_ca = MsgBox("El camp no pot quedar buit.", MsgBoxStyle.RetryCancel)
                 If (resultado_ca = vbRetry) Then
                     Exit Sub
                 Else
                     Me.Close()
                 End If
             ElseIf Principal.PortuguêsToolStripMenuItem.Checked = True Then
-                resultado_pr = CType(MsgBox("O campo não pode ficar vazio.", MsgBoxStyle.RetryCancel), String)
+                resultado_pr = MsgBox("O campo não pode ficar vazio.", MsgBoxStyle.RetryCancel)
                 If (resultado_pr = vbRetry) Then
                     Exit Sub
                 Else
                     Me.Close()
                 End If
             ElseIf Principal.EnglishToolStripMenuItem.Checked = True Then
-                resultado_en = CType(MsgBox("The field can not be empty.", MsgBoxStyle.RetryCancel), String)
+                resultado_en = MsgBox("The field can not be empty.", MsgBoxStyle.RetryCancel)
                 If (resultado_en = vbRetry) Then
                     Exit Sub
                 Else
                     Me.Close()
                 End If
             ElseIf Principal.DeutschToolStripMenuItem.Checked = True Then
-                resultado_de = CType(MsgBox("Das feld darf nicht leer sein.", MsgBoxStyle.RetryCancel), String)
+                resultado_de = MsgBox("Das feld darf nicht leer sein.", MsgBoxStyle.RetryCancel)
                 If (resultado_de = vbRetry) Then
                     Exit Sub
                 Else
                     Me.Close()
                 End If
             ElseIf Principal.ItalianoToolStripMenuItem.Checked = True Then
-                resultado_it = CType(MsgBox("Il campo non può essere vuoto.", MsgBoxStyle.RetryCancel), String)
+                resultado_it = MsgBox("Il campo non può essere vuoto.", MsgBoxStyle.RetryCancel)
                 If (resultado_it = vbRetry) Then
                     Exit Sub
                 Else
                     Me.Close()
                 End If
             ElseIf Principal.FrançaisToolStripMenuItem.Checked = True Then
-                resultado_fr = CType(MsgBox("Le champ ne peut pas être vide.", MsgBoxStyle.RetryCancel), String)
+                resultado_fr = MsgBox("Le champ ne peut pas être vide.", MsgBoxStyle.RetryCancel)
                 If (resultado_fr = vbRetry) Then
                     Exit Sub
                 Else
@@ -87,10 +86,10 @@ Public Class AbrirUrl
             ' The same language order applies here. Yes starts the page search, and No closes the
             ' dialog.
             If Principal.EspañolToolStripMenuItem.Checked = True Then
-                resultado = CType(MsgBox("La Url insertada no contiene un archivo SWF válido." & vbCrLf & "Ejemplo de una Url válida:" & vbCrLf & _
+                respuesta_es = MsgBox("La Url insertada no contiene un archivo SWF válido." & vbCrLf & "Ejemplo de una Url válida:" & vbCrLf & _
                                          "www.ejemplo.com/archivo.swf" & vbCrLf & vbCrLf & "¿Desea que SWF Visualizer inicie una búsqueda en la Url que usted indicó en busca de un archivo SWF?", _
-                                         MsgBoxStyle.YesNo), String)
-                If (resultado = vbYes) Then
+                                         MsgBoxStyle.YesNo)
+                If (respuesta_es = vbYes) Then
                     Me.Cursor = Cursors.WaitCursor
                     ' Get_request shows a failed download and returns String.Empty for it, so
                     ' only a page is searched for links.
@@ -100,10 +99,10 @@ Public Class AbrirUrl
                             ' Clearing DataSource first makes the list rebind even when the new
                             ' list replaces an earlier one.
                             .DataSource = Nothing
-                            .DataSource = Obtener_Links(response.ToString)
+                            .DataSource = Obtener_Links(response)
                             ' With no links the dialog closes and the selection window is never
                             ' shown.
-                            If .Items.Count.ToString = 0 Then
+                            If .Items.Count = 0 Then
                                 MsgBox("No se encontraron archivos SWF.", MsgBoxStyle.Exclamation)
                                 Me.Close()
                             Else
@@ -120,17 +119,17 @@ Public Class AbrirUrl
                     Me.Close()
                 End If
             ElseIf Principal.GalegoToolStripMenuItem.Checked = True Then
-                respuesta_gl = CType(MsgBox("A Url inserida non contén un arquivo SWF válido." & vbCrLf & "Exemplo dunha Url válida:" & vbCrLf & _
+                respuesta_gl = MsgBox("A Url inserida non contén un arquivo SWF válido." & vbCrLf & "Exemplo dunha Url válida:" & vbCrLf & _
                                              "www.exemplo.com/arquivo.swf" & vbCrLf & vbCrLf & "¿Desexa que SWF Visualizer inicie una procura na Url que vostede indicou na procura dun arquivo SWF?", _
-                                            MsgBoxStyle.YesNo), String)
+                                            MsgBoxStyle.YesNo)
                 If (respuesta_gl = vbYes) Then
                     Me.Cursor = Cursors.WaitCursor
                     Dim response As String = Get_request(TextBox1.Text)
                     If response <> String.Empty Then
                         With SeleccionarSWF.ListBox1
                             .DataSource = Nothing
-                            .DataSource = Obtener_Links(response.ToString)
-                            If .Items.Count.ToString = 0 Then
+                            .DataSource = Obtener_Links(response)
+                            If .Items.Count = 0 Then
                                 MsgBox("Non se atoparon arquivos SWF.", MsgBoxStyle.Exclamation)
                                 Me.Close()
                             Else
@@ -145,17 +144,17 @@ Public Class AbrirUrl
                     Me.Close()
                 End If
             ElseIf Principal.CatalàToolStripMenuItem.Checked = True Then
-                respuesta_ca = CType(MsgBox("La Url inserida no conté un fitxer SWF vàlid." & vbCrLf & "Exemple d'una Url vàlida:" & vbCrLf & _
+                respuesta_ca = MsgBox("La Url inserida no conté un fitxer SWF vàlid." & vbCrLf & "Exemple d'una Url vàlida:" & vbCrLf & _
                                              "www.exemple.com/arxiu.swf" & vbCrLf & vbCrLf & "Voleu que SWF Visualizer iniciï una recerca a la Url que vostè ha indicat a la recerca d'un arxiu SWF?", _
-                                             MsgBoxStyle.YesNo), String)
+                                             MsgBoxStyle.YesNo)
                 If (respuesta_ca = vbYes) Then
                     Me.Cursor = Cursors.WaitCursor
                     Dim response As String = Get_request(TextBox1.Text)
                     If response <> String.Empty Then
                         With SeleccionarSWF.ListBox1
                             .DataSource = Nothing
-                            .DataSource = Obtener_Links(response.ToString)
-                            If .Items.Count.ToString = 0 Then
+                            .DataSource = Obtener_Links(response)
+                            If .Items.Count = 0 Then
                                 MsgBox("No es van trobar arxius SWF.", MsgBoxStyle.Exclamation)
                                 Me.Close()
                             Else
@@ -170,17 +169,17 @@ Public Class AbrirUrl
                     Me.Close()
                 End If
             ElseIf Principal.PortuguêsToolStripMenuItem.Checked = True Then
-                respuesta_pr = CType(MsgBox("A Url inserida não contém um arquivo SWF válido." & vbCrLf & "Exemplo de uma Url válida:" & vbCrLf & _
+                respuesta_pr = MsgBox("A Url inserida não contém um arquivo SWF válido." & vbCrLf & "Exemplo de uma Url válida:" & vbCrLf & _
                                             "www.exemplo.com/arquivo.swf" & vbCrLf & vbCrLf & "Deseja que SWF Visualizer inicie uma busca na Url que você indicou em procura de um arquivo SWF?", _
-                                            MsgBoxStyle.YesNo), String)
+                                            MsgBoxStyle.YesNo)
                 If (respuesta_pr = vbYes) Then
                     Me.Cursor = Cursors.WaitCursor
                     Dim response As String = Get_request(TextBox1.Text)
                     If response <> String.Empty Then
                         With SeleccionarSWF.ListBox1
                             .DataSource = Nothing
-                            .DataSource = Obtener_Links(response.ToString)
-                            If .Items.Count.ToString = 0 Then
+                            .DataSource = Obtener_Links(response)
+                            If .Items.Count = 0 Then
                                 MsgBox("Não se encontraram arquivos SWF.", MsgBoxStyle.Exclamation)
                                 Me.Close()
                             Else
@@ -195,17 +194,17 @@ Public Class AbrirUrl
                     Me.Close()
                 End If
             ElseIf Principal.EnglishToolStripMenuItem.Checked = True Then
-                respuesta_en = CType(MsgBox("The Url inserted does not contain a valid SWF file." & vbCrLf & "Example of a valid Url:" & vbCrLf & _
+                respuesta_en = MsgBox("The Url inserted does not contain a valid SWF file." & vbCrLf & "Example of a valid Url:" & vbCrLf & _
                                             "www.example.com/file.swf" & vbCrLf & vbCrLf & "Would you like SWF Visualizer start a search in the Url you listed in search of a SWF file?", _
-                                            MsgBoxStyle.YesNo), String)
+                                            MsgBoxStyle.YesNo)
                 If (respuesta_en = vbYes) Then
                     Me.Cursor = Cursors.WaitCursor
                     Dim response As String = Get_request(TextBox1.Text)
                     If response <> String.Empty Then
                         With SeleccionarSWF.ListBox1
                             .DataSource = Nothing
-                            .DataSource = Obtener_Links(response.ToString)
-                            If .Items.Count.ToString = 0 Then
+                            .DataSource = Obtener_Links(response)
+                            If .Items.Count = 0 Then
                                 MsgBox("SWF files not found.", MsgBoxStyle.Exclamation)
                                 Me.Close()
                             Else
@@ -220,17 +219,17 @@ Public Class AbrirUrl
                     Me.Close()
                 End If
             ElseIf Principal.DeutschToolStripMenuItem.Checked = True Then
-                respuesta_de = CType(MsgBox("Die Url eingefügt SWF-datei enthält keine gültigkeit.." & vbCrLf & "Beispiel für eine gültige Url:" & vbCrLf & _
+                respuesta_de = MsgBox("Die Url eingefügt SWF-datei enthält keine gültigkeit.." & vbCrLf & "Beispiel für eine gültige Url:" & vbCrLf & _
                                             "www.beispiel.com/archivieren.swf" & vbCrLf & vbCrLf & "Möchten sie SWF-Visualizer starten sie eine suche in der Url, die sie auf der suche nach einer SWF-datei enthalten sind?", _
-                                            MsgBoxStyle.YesNo), String)
+                                            MsgBoxStyle.YesNo)
                 If (respuesta_de = vbYes) Then
                     Me.Cursor = Cursors.WaitCursor
                     Dim response As String = Get_request(TextBox1.Text)
                     If response <> String.Empty Then
                         With SeleccionarSWF.ListBox1
                             .DataSource = Nothing
-                            .DataSource = Obtener_Links(response.ToString)
-                            If .Items.Count.ToString = 0 Then
+                            .DataSource = Obtener_Links(response)
+                            If .Items.Count = 0 Then
                                 MsgBox("SWF-dateien nicht gefunden.", MsgBoxStyle.Exclamation)
                                 Me.Close()
                             Else
@@ -245,17 +244,17 @@ Public Class AbrirUrl
                     Me.Close()
                 End If
             ElseIf Principal.ItalianoToolStripMenuItem.Checked = True Then
-                respuesta_it = CType(MsgBox("La Url inserito non contiene un archivio SWF valido." & vbCrLf & "Esempio di un Url valido:" & vbCrLf & _
+                respuesta_it = MsgBox("La Url inserito non contiene un archivio SWF valido." & vbCrLf & "Esempio di un Url valido:" & vbCrLf & _
                                             "www.esempio.com/archivio.swf" & vbCrLf & vbCrLf & "Vuoi SWF Visualizer iniziare una ricerca nella Url che avete elencato in cerca di un archivio SWF?", _
-                                            MsgBoxStyle.YesNo), String)
+                                            MsgBoxStyle.YesNo)
                 If (respuesta_it = vbYes) Then
                     Me.Cursor = Cursors.WaitCursor
                     Dim response As String = Get_request(TextBox1.Text)
                     If response <> String.Empty Then
                         With SeleccionarSWF.ListBox1
                             .DataSource = Nothing
-                            .DataSource = Obtener_Links(response.ToString)
-                            If .Items.Count.ToString = 0 Then
+                            .DataSource = Obtener_Links(response)
+                            If .Items.Count = 0 Then
                                 MsgBox("I archivio SWF non trovato.", MsgBoxStyle.Exclamation)
                                 Me.Close()
                             Else
@@ -270,17 +269,17 @@ Public Class AbrirUrl
                     Me.Close()
                 End If
             ElseIf Principal.FrançaisToolStripMenuItem.Checked = True Then
-                respuesta_fr = CType(MsgBox("L'Url inséré ne contient pas valide fichier SWF." & vbCrLf & "Exemple d'une Url valide:" & vbCrLf & _
+                respuesta_fr = MsgBox("L'Url inséré ne contient pas valide fichier SWF." & vbCrLf & "Exemple d'une Url valide:" & vbCrLf & _
                                             "www.exemple.com/fichier.swf" & vbCrLf & vbCrLf & "Aimeriez-vous SWF Visualizer lancer une recherche dans l'Url que vous avez énumérés à la recherche d'un fichier SWF?", _
-                                            MsgBoxStyle.YesNo), String)
+                                            MsgBoxStyle.YesNo)
                 If (respuesta_fr = vbYes) Then
                     Me.Cursor = Cursors.WaitCursor
                     Dim response As String = Get_request(TextBox1.Text)
                     If response <> String.Empty Then
                         With SeleccionarSWF.ListBox1
                             .DataSource = Nothing
-                            .DataSource = Obtener_Links(response.ToString)
-                            If .Items.Count.ToString = 0 Then
+                            .DataSource = Obtener_Links(response)
+                            If .Items.Count = 0 Then
                                 MsgBox("Les fichiers SWF ne trouve pas.", MsgBoxStyle.Exclamation)
                                 Me.Close()
                             Else
@@ -331,7 +330,7 @@ Public Class AbrirUrl
             For Each busqueda As System.Text.RegularExpressions.Match In Coleccion
                 ' The closing quote that the pattern requires is stripped from each result.
                 ' Duplicates are kept, so a link that appears twice is listed and counted twice.
-                Resultados.Add(Replace(busqueda.Value.ToString, Chr(34), String.Empty))
+                Resultados.Add(Replace(busqueda.Value, Chr(34), String.Empty))
             Next
             Return Resultados
         Catch ex As Exception
@@ -377,8 +376,7 @@ Public Class AbrirUrl
                 ' The reader decodes as UTF-8 unless the body starts with a byte order mark. The
                 ' response charset is not consulted.
                 Using istream As IO.StreamReader = New IO.StreamReader(response.GetResponseStream)
-                    Dim resp As String = ""
-                    resp = istream.ReadToEnd
+                    Dim resp As String = istream.ReadToEnd
                     istream.Close()
                     response.Close()
                     Return resp

@@ -249,7 +249,7 @@ Public Class Principal
                 MsgBox("Il n'ya pas de fichier chargé." & vbCrLf & "Vous devez charger un avant d'utiliser cette fonction.", MsgBoxStyle.Exclamation)
             End If
         Else
-            AxShockwaveFlash1.GotoFrame("0") 'nos llevamos al primer fotograma
+            AxShockwaveFlash1.GotoFrame(0) 'nos llevamos al primer fotograma
         End If
     End Sub 'nos llevamos al primer fotograma
     Private Sub BotonAtras_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles BotonAtras.Click
@@ -761,7 +761,7 @@ Public Class Principal
                 MsgBox("Il n'ya pas de fichier chargé." & vbCrLf & "Vous devez charger un avant d'utiliser cette fonction.", MsgBoxStyle.Exclamation)
             End If
         Else
-            AxShockwaveFlash1.GotoFrame("0") 'nos llevamos al primer fotograma
+            AxShockwaveFlash1.GotoFrame(0) 'nos llevamos al primer fotograma
         End If
     End Sub 'nos llevamos al primer fotograma
     Private Sub AtrásToolStripMenuItem_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles AtrásToolStripMenuItem.Click
