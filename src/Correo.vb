@@ -12,11 +12,11 @@ Public Class Correo
         ' follow whichever language menu item is checked in Principal. If no item is checked, no
         ' box is shown, though the form still closes on success.
         Dim idioma As String = Archivo_Ini.leer("CONFIG", "idioma", "")
-        If idioma = "Español" Then                           '// Si está configurado en español.
+        If idioma = "Español" Then                                  '// Si está configurado en español.
             Call Idiomas.Español()
-        ElseIf idioma = "Galego" Then                           '// Si está configurado en idioma galego.
+        ElseIf idioma = "Galego" Then                                  '// Si está configurado en idioma galego.
             Call Idiomas.Galego()
-        ElseIf idioma = "Català" Then                           '// Si está configurado en idioma catalán.
+        ElseIf idioma = "Català" Then                                  '// Si está configurado en idioma catalán.
             Call Idiomas.Català()
         ElseIf idioma = "Português" Then
             Call Idiomas.Português()
